@@ -1,0 +1,3 @@
+Public Class frm11_1
+    Inherits Form
+End Class

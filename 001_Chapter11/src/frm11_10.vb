@@ -1,0 +1,3 @@
+Public Class frm11_10
+    Inherits Form
+End Class

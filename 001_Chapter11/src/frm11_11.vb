@@ -1,0 +1,3 @@
+Public Class frm11_11
+    Inherits Form
+End Class

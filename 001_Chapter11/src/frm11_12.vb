@@ -1,0 +1,3 @@
+Public Class frm11_12
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_13
+    Inherits Form
+End Class

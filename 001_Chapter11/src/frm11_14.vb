@@ -1,0 +1,3 @@
+Public Class frm11_14
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_15
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_16
+    Inherits Form
+End Class

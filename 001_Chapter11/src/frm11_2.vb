@@ -1,0 +1,3 @@
+Public Class frm11_2
+    Inherits Form
+End Class

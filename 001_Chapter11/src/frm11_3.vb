@@ -1,0 +1,3 @@
+Public Class frm11_3
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_4
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_5
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_6
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_7
+    Inherits Form
+End Class

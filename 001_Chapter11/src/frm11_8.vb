@@ -1,0 +1,3 @@
+Public Class frm11_8
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm11_9
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm12_1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm12_2
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm12_3
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm12_4
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm12_5
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm12_6
+    Inherits Form
+End Class

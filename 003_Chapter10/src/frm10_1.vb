@@ -1,0 +1,3 @@
+Public Class frm10_1
+    Inherits Form
+End Class

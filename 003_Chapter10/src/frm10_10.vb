@@ -1,0 +1,3 @@
+Public Class frm10_10
+    Inherits Form
+End Class

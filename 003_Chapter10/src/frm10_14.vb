@@ -1,0 +1,3 @@
+Public Class frm10_14
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_15
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_16
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_2
+    Inherits Form
+End Class

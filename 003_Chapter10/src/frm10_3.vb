@@ -1,0 +1,3 @@
+Public Class frm10_3
+    Inherits Form
+End Class

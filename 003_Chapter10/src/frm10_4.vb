@@ -1,0 +1,3 @@
+Public Class frm10_4
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_5
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_6
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_7
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm10_8
+    Inherits Form
+End Class

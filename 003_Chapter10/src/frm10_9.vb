@@ -1,0 +1,3 @@
+Public Class frm10_9
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm7_12
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm7_2
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm7_3
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm7_4
+    Inherits Form
+End Class

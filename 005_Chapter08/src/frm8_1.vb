@@ -1,0 +1,3 @@
+Public Class frm8_1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm8_10
+    Inherits Form
+End Class

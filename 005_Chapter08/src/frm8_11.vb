@@ -1,0 +1,3 @@
+Public Class frm8_11
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm8_12
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm8_13
+    Inherits Form
+End Class

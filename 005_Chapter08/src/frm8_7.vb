@@ -1,0 +1,3 @@
+Public Class frm8_7
+    Inherits Form
+End Class

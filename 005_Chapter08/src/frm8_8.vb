@@ -1,0 +1,3 @@
+Public Class frm8_8
+    Inherits Form
+End Class

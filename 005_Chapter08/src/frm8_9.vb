@@ -1,0 +1,3 @@
+Public Class frm8_9
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm9_1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm9_10
+    Inherits Form
+End Class

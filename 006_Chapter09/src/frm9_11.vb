@@ -1,0 +1,3 @@
+Public Class frm9_11
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm9_12
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm9_13
+    Inherits Form
+End Class

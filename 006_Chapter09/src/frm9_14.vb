@@ -1,0 +1,3 @@
+Public Class frm9_14
+    Inherits Form
+End Class

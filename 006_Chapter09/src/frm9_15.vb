@@ -1,0 +1,3 @@
+Public Class frm9_15
+    Inherits Form
+End Class

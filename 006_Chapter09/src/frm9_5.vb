@@ -1,0 +1,3 @@
+Public Class frm9_5
+    Inherits Form
+End Class

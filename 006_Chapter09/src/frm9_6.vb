@@ -1,0 +1,3 @@
+Public Class frm9_6
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frm9_7
+    Inherits Form
+End Class

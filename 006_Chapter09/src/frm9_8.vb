@@ -1,0 +1,3 @@
+Public Class frm9_8
+    Inherits Form
+End Class
