@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Drives the programs' windows as a user does: shows a window, clicks a button, and reads the
-''' modal window (an exercise or a message box) that the click brings up before closing it.
+''' modal window (an exercise or a message box) that the click brings up before closing and
+''' disposing it.
 ''' </summary>
 Friend Module Ui
 
@@ -39,6 +40,8 @@ Friend Module Ui
         timer.Start()
         action()
         timer.Dispose()
+        ' A window left to the finalizer may crash Mono when it disposes it there.
+        If opened IsNot Nothing Then opened.Dispose()
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Return opened
     End Function
