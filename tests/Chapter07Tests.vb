@@ -5,11 +5,7 @@ Public Class Chapter07Tests
 
     <Fact>
     Sub EachLauncherButtonOpensItsExerciseModally()
-        Using launcher As New frmMain
-            For n As Integer = 1 To 12
-                Assert.Equal("frm7_" & n, Click(launcher, "btn7_" & n).GetType().Name)
-            Next
-        End Using
+        EachButtonOpensItsExercise(New frmMain, "7", 12)
     End Sub
 
     <Fact>

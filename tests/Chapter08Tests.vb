@@ -4,11 +4,7 @@ Public Class Chapter08Tests
 
     <Fact>
     Sub EachLauncherButtonOpensItsExerciseModally()
-        Using launcher As New frmMain
-            For n As Integer = 1 To 16
-                Assert.Equal("frm8_" & n, Click(launcher, "btn8_" & n).GetType().Name)
-            Next
-        End Using
+        EachButtonOpensItsExercise(New frmMain, "8", 16)
     End Sub
 
     <Fact>

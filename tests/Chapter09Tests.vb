@@ -4,11 +4,7 @@ Public Class Chapter09Tests
 
     <Fact>
     Sub EachLauncherButtonOpensItsExerciseModally()
-        Using launcher As New frmMain
-            For n As Integer = 1 To 21
-                Assert.Equal("frm9_" & n, Click(launcher, "btn9_" & n).GetType().Name)
-            Next
-        End Using
+        EachButtonOpensItsExercise(New frmMain, "9", 21)
     End Sub
 
     <Fact>

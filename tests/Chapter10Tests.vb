@@ -4,11 +4,7 @@ Public Class Chapter10Tests
 
     <Fact>
     Sub EachLauncherButtonOpensItsExerciseModally()
-        Using launcher As New frmMain
-            For n As Integer = 1 To 16
-                Assert.Equal("frm10_" & n, Click(launcher, "btn10_" & n).GetType().Name)
-            Next
-        End Using
+        EachButtonOpensItsExercise(New frmMain, "10", 16)
     End Sub
 
     <Fact>

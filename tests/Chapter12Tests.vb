@@ -4,10 +4,6 @@ Public Class Chapter12Tests
 
     <Fact>
     Sub EachLauncherButtonOpensItsExerciseModally()
-        Using launcher As New frmMain
-            For n As Integer = 1 To 6
-                Assert.Equal("frm12_" & n, Click(launcher, "btn12_" & n).GetType().Name)
-            Next
-        End Using
+        EachButtonOpensItsExercise(New frmMain, "12", 6)
     End Sub
 End Class

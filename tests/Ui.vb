@@ -53,6 +53,19 @@ Friend Module Ui
         Return text
     End Function
 
+    ''' <summary>
+    ''' Clicks each of the launcher's buttons btnC_1 to btnC_count (or the name that buttonName gives)
+    ''' and checks that it opens frmC_n modally.
+    ''' </summary>
+    Sub EachButtonOpensItsExercise(launcher As Form, chapter As String, count As Integer, Optional buttonName As Func(Of Integer, String) = Nothing)
+        Using launcher
+            For n As Integer = 1 To count
+                Dim opened = Click(launcher, If(buttonName Is Nothing, "btn" & chapter & "_" & n, buttonName(n)))
+                Assert.Equal("frm" & chapter & "_" & n, opened?.GetType().Name)
+            Next
+        End Using
+    End Sub
+
     ''' <summary>Opens the exercise from its launcher button and hands it to look while it is open.</summary>
     Sub Exercise(launcher As Form, buttonName As String, look As Action(Of Form))
         Using launcher
