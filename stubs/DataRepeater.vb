@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.DataRepeater, which can't be had here. It lists one
 ' item for each record of DataSource and DataMember in a scrolling panel: each item holds copies of
 ' ItemTemplate's controls, laid out as in the template, and shows its record through the template
-' controls' own DataBindings. The current item follows the data source's position.
+' controls' own DataBindings, where they are bound to the same list as the repeater. The current
+' item follows the data source's position.
 Namespace Global.Microsoft.VisualBasic.PowerPacks
 
     Public Class DataRepeater
@@ -75,7 +76,6 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
                 item.Dispose()
             Next
             items.Clear()
-            Dim fields As System.ComponentModel.PropertyDescriptorCollection = manager.GetItemProperties()
             For i As Integer = 0 To manager.Count - 1
                 Dim item As New System.Windows.Forms.Panel With {
                     .Bounds = New System.Drawing.Rectangle(New System.Drawing.Point(0, i * ItemTemplate.Height + AutoScrollPosition.Y), ItemTemplate.Size),
@@ -87,9 +87,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
                     copy.Bounds = template.Bounds
                     copy.Text = template.Text
                     For Each binding As System.Windows.Forms.Binding In template.DataBindings
-                        Dim field As System.ComponentModel.PropertyDescriptor = fields.Find(binding.BindingMemberInfo.BindingField, True)
+                        ' A binding to another list than the repeater's shows that list's current record.
+                        Dim source As System.Windows.Forms.CurrencyManager = CType(BindingContext(binding.DataSource, binding.BindingMemberInfo.BindingPath), System.Windows.Forms.CurrencyManager)
+                        Dim field As System.ComponentModel.PropertyDescriptor = source.GetItemProperties().Find(binding.BindingMemberInfo.BindingField, True)
                         If field IsNot Nothing Then
-                            CallByName(copy, binding.PropertyName, CallType.Let, field.GetValue(manager.List(i)))
+                            CallByName(copy, binding.PropertyName, CallType.Let, field.GetValue(If(source Is manager, manager.List(i), source.Current)))
                         End If
                     Next
                     item.Controls.Add(copy)

@@ -86,6 +86,11 @@ Public Class Chapter08Tests
                 Click(form, "btnRemoveRecord")
                 Dim names = grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("NAME").Value)
                 Assert.Equal({"山田太郎", "鈴木一郎", "田中美咲", "高橋健太"}, names)
+                ' More clicks than records: the last ones find the table empty.
+                For i As Integer = 1 To 8
+                    Click(form, "btnRemoveRecord")
+                Next
+                Assert.Equal("-1", Find(Of Label)(form, "lblPosition").Text)
             End Sub)
     End Sub
 

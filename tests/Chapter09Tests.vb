@@ -98,11 +98,11 @@ Public Class Chapter09Tests
             Sub(form)
                 Dim repeater = Find(Of Microsoft.VisualBasic.PowerPacks.DataRepeater)(form, "DataRepeater1")
                 Dim navigator = Find(Of BindingNavigator)(form, "BindingNavigator1")
-                Assert.Equal(5, form.Controls.Find("txtNameData", True).Length)
-                Assert.False(navigator.AddNewItem.Enabled)
-                Assert.False(navigator.DeleteItem.Enabled)
+                Assert.Equal({"山田太郎", "佐藤花子", "鈴木一郎", "田中美咲", "高橋健太"}, form.Controls.Find("txtNameData", True).Select(Function(c) c.Text))
                 navigator.MoveNextItem.PerformClick()
                 Assert.Equal(1, repeater.CurrentItemIndex)
+                Assert.False(navigator.Items("BindingNavigatorAddNewItem").Enabled)
+                Assert.False(navigator.Items("BindingNavigatorDeleteItem").Enabled)
                 navigator.MoveLastItem.PerformClick()
                 Assert.Equal(4, repeater.CurrentItemIndex)
             End Sub)
@@ -117,6 +117,7 @@ Public Class Chapter09Tests
                 name.Text = "鈴木一郎"
                 Click(form, "btnSearch")
                 Assert.Equal(2, repeater.CurrentItemIndex)
+                Assert.Equal("1003", form.Controls.Find("txtEmpnoData", True)(2).Text)
                 name.Text = "いない人"
                 Click(form, "btnSearch")
                 Assert.Equal(2, repeater.CurrentItemIndex)

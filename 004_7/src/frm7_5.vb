@@ -12,6 +12,8 @@ Public Class frm7_5
 
     Private Sub btnImageClear_Click(sender As System.Object, e As System.EventArgs) Handles btnImageClear.Click
         'イメージをnullにする
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        oldImage?.Dispose()
     End Sub
 End Class

@@ -50,7 +50,7 @@ Public Class frm8_15
     'レコード削除ボタン
     Private Sub btnRemoveRecord_Click(sender As Object, e As EventArgs) Handles btnRemoveRecord.Click
         ' Removes the row from the loaded DataSet only, since no Update is ever called. With no
-        ' rows left there is no current item, and RemoveCurrent throws.
-        BindingSource1.RemoveCurrent()
+        ' rows left there is no current item, and nothing is removed.
+        If BindingSource1.Count > 0 Then BindingSource1.RemoveCurrent()
     End Sub
 End Class

@@ -12,6 +12,7 @@ Public Class frmMain
         ' ShowDialog blocks here until the exercise window closes, so only one exercise is open at
         ' a time and the launcher takes no clicks meanwhile.
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -19,6 +20,7 @@ Public Class frmMain
 
         Dim frm As New frm8_2()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -26,6 +28,7 @@ Public Class frmMain
 
         Dim frm As New frm8_3()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -33,6 +36,7 @@ Public Class frmMain
 
         Dim frm As New frm8_4()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -40,6 +44,7 @@ Public Class frmMain
 
         Dim frm As New frm8_5()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -47,6 +52,7 @@ Public Class frmMain
 
         Dim frm As New frm8_6()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -54,6 +60,7 @@ Public Class frmMain
 
         Dim frm As New frm8_7()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -61,6 +68,7 @@ Public Class frmMain
 
         Dim frm As New frm8_8()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -68,6 +76,7 @@ Public Class frmMain
 
         Dim frm As New frm8_9()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -75,6 +84,7 @@ Public Class frmMain
 
         Dim frm As New frm8_10()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -82,6 +92,7 @@ Public Class frmMain
 
         Dim frm As New frm8_11()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -89,6 +100,7 @@ Public Class frmMain
 
         Dim frm As New frm8_12()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -96,6 +108,7 @@ Public Class frmMain
 
         Dim frm As New frm8_13()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -103,6 +116,7 @@ Public Class frmMain
 
         Dim frm As New frm8_14()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -110,6 +124,7 @@ Public Class frmMain
 
         Dim frm As New frm8_15()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -117,6 +132,7 @@ Public Class frmMain
 
         Dim frm As New frm8_16()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 

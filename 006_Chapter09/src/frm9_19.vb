@@ -12,8 +12,8 @@ Public Class frm9_19
         da.Fill(ds, "USER_TBL")
 
         'データリピーターにバインドする
-        txtEmpno.DataBindings.Add("Text", ds.Tables(0), "EMPNO")
-        txtName.DataBindings.Add("Text", ds.Tables(0), "NAME")
+        txtEmpno.DataBindings.Add("Text", ds, "USER_TBL.EMPNO")
+        txtName.DataBindings.Add("Text", ds, "USER_TBL.NAME")
 
         DataRepeater1.DataSource = ds
         DataRepeater1.DataMember = "USER_TBL"

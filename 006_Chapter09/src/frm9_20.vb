@@ -16,8 +16,8 @@ Public Class frm9_20
         SDA.Fill(DS, "USER_TBL") 'データセットに格納したときのテーブル名をUSER_TBLとする。
 
         '▼テキストボックスへのデータバインディング
-        txtEmpnoData.DataBindings.Add("Text", DS.Tables(0), "EMPNO") '従業員番号データのテキストボックスへ
-        txtNameData.DataBindings.Add("Text", DS.Tables(0), "NAME")   '名前データのテキストボックスへ
+        txtEmpnoData.DataBindings.Add("Text", BindingSource1, "EMPNO") '従業員番号データのテキストボックスへ
+        txtNameData.DataBindings.Add("Text", BindingSource1, "NAME")   '名前データのテキストボックスへ
 
         '▼BindingNavigatorへのデータバインディング
         BindingSource1.DataSource = DS             'データセットの登録
@@ -30,7 +30,9 @@ Public Class frm9_20
         DataRepeater1.AllowUserToAddItems = False    '行追加不可
         DataRepeater1.AllowUserToDeleteItems = False '行削除不可
 
-        ' Set after the navigator is bound, since binding resets these buttons' state.
+        ' Taken from the navigator, which would enable them again at each move, and then disabled.
+        BindingNavigator1.AddNewItem = Nothing
+        BindingNavigator1.DeleteItem = Nothing
         BindingNavigatorAddNewItem.Enabled = False '新規追加を選択させない。
         BindingNavigatorDeleteItem.Enabled = False '削除を選択させない。
 

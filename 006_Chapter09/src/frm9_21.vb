@@ -17,9 +17,9 @@ Public Class frm9_21
         ' below must use that same name.
         Da.Fill(Ds, "USER_TBL")
 
-        ' Ds.Tables(0) is USER_TBL, the only table Fill adds.
-        txtEmpnoData.DataBindings.Add("Text", Ds.Tables(0), "EMPNO")
-        txtNameData.DataBindings.Add("Text", Ds.Tables(0), "NAME")
+        ' Bound to BindingSource1, the same list as the repeater, so each item shows its own row.
+        txtEmpnoData.DataBindings.Add("Text", BindingSource1, "EMPNO")
+        txtNameData.DataBindings.Add("Text", BindingSource1, "NAME")
 
         BindingSource1.DataSource = Ds
         BindingSource1.DataMember = "USER_TBL"
