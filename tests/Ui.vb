@@ -54,13 +54,12 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Clicks each of the launcher's buttons btnC_1 to btnC_count (or the name that buttonName gives)
-    ''' and checks that it opens frmC_n modally.
+    ''' Clicks each of the launcher's buttons btnC_1 to btnC_count and checks that it opens frmC_n modally.
     ''' </summary>
-    Sub EachButtonOpensItsExercise(launcher As Form, chapter As String, count As Integer, Optional buttonName As Func(Of Integer, String) = Nothing)
+    Sub EachButtonOpensItsExercise(launcher As Form, chapter As String, count As Integer)
         Using launcher
             For n As Integer = 1 To count
-                Dim opened = Click(launcher, If(buttonName Is Nothing, "btn" & chapter & "_" & n, buttonName(n)))
+                Dim opened = Click(launcher, "btn" & chapter & "_" & n)
                 Assert.Equal("frm" & chapter & "_" & n, opened?.GetType().Name)
             Next
         End Using

@@ -28,7 +28,7 @@ Partial Class frmMain
         Me.btn11_14 = New System.Windows.Forms.Button()
         Me.btn11_13 = New System.Windows.Forms.Button()
         Me.btn11_12 = New System.Windows.Forms.Button()
-        Me.btn10_11 = New System.Windows.Forms.Button()
+        Me.btn11_11 = New System.Windows.Forms.Button()
         Me.btn11_10 = New System.Windows.Forms.Button()
         Me.btn11_9 = New System.Windows.Forms.Button()
         Me.btn11_8 = New System.Windows.Forms.Button()
@@ -50,7 +50,7 @@ Partial Class frmMain
         Me.Panel1.Controls.Add(Me.btn11_14)
         Me.Panel1.Controls.Add(Me.btn11_13)
         Me.Panel1.Controls.Add(Me.btn11_12)
-        Me.Panel1.Controls.Add(Me.btn10_11)
+        Me.Panel1.Controls.Add(Me.btn11_11)
         Me.Panel1.Controls.Add(Me.btn11_10)
         Me.Panel1.Controls.Add(Me.btn11_9)
         Me.Panel1.Controls.Add(Me.btn11_8)
@@ -127,17 +127,17 @@ Partial Class frmMain
         Me.btn11_12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn11_12.UseVisualStyleBackColor = True
         '
-        'btn10_11
+        'btn11_11
         '
-        Me.btn10_11.Dock = System.Windows.Forms.DockStyle.Top
-        Me.btn10_11.Font = New System.Drawing.Font("メイリオ", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.btn10_11.Location = New System.Drawing.Point(0, 340)
-        Me.btn10_11.Name = "btn10_11"
-        Me.btn10_11.Size = New System.Drawing.Size(267, 34)
-        Me.btn10_11.TabIndex = 12
-        Me.btn10_11.Text = "11-11"
-        Me.btn10_11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn10_11.UseVisualStyleBackColor = True
+        Me.btn11_11.Dock = System.Windows.Forms.DockStyle.Top
+        Me.btn11_11.Font = New System.Drawing.Font("メイリオ", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btn11_11.Location = New System.Drawing.Point(0, 340)
+        Me.btn11_11.Name = "btn11_11"
+        Me.btn11_11.Size = New System.Drawing.Size(267, 34)
+        Me.btn11_11.TabIndex = 12
+        Me.btn11_11.Text = "11-11"
+        Me.btn11_11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btn11_11.UseVisualStyleBackColor = True
         '
         'btn11_10
         '
@@ -279,7 +279,7 @@ Partial Class frmMain
     Friend WithEvents btn11_14 As System.Windows.Forms.Button
     Friend WithEvents btn11_13 As System.Windows.Forms.Button
     Friend WithEvents btn11_12 As System.Windows.Forms.Button
-    Friend WithEvents btn10_11 As System.Windows.Forms.Button
+    Friend WithEvents btn11_11 As System.Windows.Forms.Button
     Friend WithEvents btn11_10 As System.Windows.Forms.Button
     Friend WithEvents btn11_9 As System.Windows.Forms.Button
     Friend WithEvents btn11_8 As System.Windows.Forms.Button

@@ -82,9 +82,7 @@ Public Class frmMain
 
 
     '11.11
-    Private Sub btn10_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn10_11.Click
-        ' The 11-11 button is named btn10_11 though its text reads "11-11"; this Handles clause
-        ' must use that name, or the button stops opening frm11_11.
+    Private Sub btn11_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn11_11.Click
         Dim s As New frm11_11
         s.ShowDialog()
         s.Dispose()
