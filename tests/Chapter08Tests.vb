@@ -69,7 +69,7 @@ Public Class Chapter08Tests
                 Dim grid = Find(Of DataGridView)(form, "DataGridView1")
                 Dim position = Find(Of Label)(form, "lblPosition")
                 Assert.Equal("5", Find(Of Label)(form, "lblRecordCount").Text)
-                For Each move In {("btnMoveLast", 4), ("btnmovePrevious", 3), ("btnMoveFirst", 0), ("btnMoveNext", 1)}
+                For Each move In {("btnMoveLast", 4), ("btnMovePrevious", 3), ("btnMoveFirst", 0), ("btnMoveNext", 1)}
                     Click(form, move.Item1)
                     Assert.Equal(move.Item2.ToString(), position.Text)
                     Assert.Equal(move.Item2, grid.CurrentCell.RowIndex)

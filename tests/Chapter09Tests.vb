@@ -17,7 +17,7 @@ Public Class Chapter09Tests
                 Find(Of CheckBox)(form, "chkColumnHeadersVisible").Checked = False
                 Assert.False(grid.ColumnHeadersVisible)
                 columns.SelectedItem = "NAME"
-                Dim columnBox = Find(Of CheckBox)(form, "chkColmunVisible")
+                Dim columnBox = Find(Of CheckBox)(form, "chkColumnVisible")
                 Assert.True(columnBox.Checked)
                 columnBox.Checked = False
                 Assert.False(grid.Columns("NAME").Visible)

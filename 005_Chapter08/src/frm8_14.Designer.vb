@@ -27,7 +27,7 @@ Partial Class frm8_14
         Me.btnMoveLast = New System.Windows.Forms.Button()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.btnMoveNext = New System.Windows.Forms.Button()
-        Me.btnmovePrevious = New System.Windows.Forms.Button()
+        Me.btnMovePrevious = New System.Windows.Forms.Button()
         Me.btnMoveFirst = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblPosition = New System.Windows.Forms.Label()
@@ -67,14 +67,14 @@ Partial Class frm8_14
         Me.btnMoveNext.Text = ">"
         Me.btnMoveNext.UseVisualStyleBackColor = True
         '
-        'btnmovePrevious
+        'btnMovePrevious
         '
-        Me.btnmovePrevious.Location = New System.Drawing.Point(64, 12)
-        Me.btnmovePrevious.Name = "btnmovePrevious"
-        Me.btnmovePrevious.Size = New System.Drawing.Size(46, 32)
-        Me.btnmovePrevious.TabIndex = 6
-        Me.btnmovePrevious.Text = "<"
-        Me.btnmovePrevious.UseVisualStyleBackColor = True
+        Me.btnMovePrevious.Location = New System.Drawing.Point(64, 12)
+        Me.btnMovePrevious.Name = "btnMovePrevious"
+        Me.btnMovePrevious.Size = New System.Drawing.Size(46, 32)
+        Me.btnMovePrevious.TabIndex = 6
+        Me.btnMovePrevious.Text = "<"
+        Me.btnMovePrevious.UseVisualStyleBackColor = True
         '
         'btnMoveFirst
         '
@@ -133,7 +133,7 @@ Partial Class frm8_14
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.btnMoveLast)
         Me.Controls.Add(Me.btnMoveNext)
-        Me.Controls.Add(Me.btnmovePrevious)
+        Me.Controls.Add(Me.btnMovePrevious)
         Me.Controls.Add(Me.btnMoveFirst)
         Me.Font = New System.Drawing.Font("メイリオ", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Margin = New System.Windows.Forms.Padding(6)
@@ -149,7 +149,7 @@ Partial Class frm8_14
     Friend WithEvents btnMoveLast As System.Windows.Forms.Button
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents btnMoveNext As System.Windows.Forms.Button
-    Friend WithEvents btnmovePrevious As System.Windows.Forms.Button
+    Friend WithEvents btnMovePrevious As System.Windows.Forms.Button
     Friend WithEvents btnMoveFirst As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblPosition As System.Windows.Forms.Label

@@ -26,7 +26,7 @@ Public Class frm8_14
         BindingSource1.MoveFirst()
     End Sub
 
-    Private Sub btnmovePrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmovePrevious.Click
+    Private Sub btnMovePrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMovePrevious.Click
         BindingSource1.MovePrevious()
     End Sub
 

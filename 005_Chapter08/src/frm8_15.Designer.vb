@@ -30,7 +30,7 @@ Partial Class frm8_15
         Me.btnMoveFirst = New System.Windows.Forms.Button()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.btnMoveNext = New System.Windows.Forms.Button()
-        Me.btnmovePrevious = New System.Windows.Forms.Button()
+        Me.btnMovePrevious = New System.Windows.Forms.Button()
         Me.btnRemoveRecord = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -93,14 +93,14 @@ Partial Class frm8_15
         Me.btnMoveNext.Text = ">"
         Me.btnMoveNext.UseVisualStyleBackColor = True
         '
-        'btnmovePrevious
+        'btnMovePrevious
         '
-        Me.btnmovePrevious.Location = New System.Drawing.Point(63, 12)
-        Me.btnmovePrevious.Name = "btnmovePrevious"
-        Me.btnmovePrevious.Size = New System.Drawing.Size(46, 32)
-        Me.btnmovePrevious.TabIndex = 15
-        Me.btnmovePrevious.Text = "<"
-        Me.btnmovePrevious.UseVisualStyleBackColor = True
+        Me.btnMovePrevious.Location = New System.Drawing.Point(63, 12)
+        Me.btnMovePrevious.Name = "btnMovePrevious"
+        Me.btnMovePrevious.Size = New System.Drawing.Size(46, 32)
+        Me.btnMovePrevious.TabIndex = 15
+        Me.btnMovePrevious.Text = "<"
+        Me.btnMovePrevious.UseVisualStyleBackColor = True
         '
         'btnRemoveRecord
         '
@@ -123,7 +123,7 @@ Partial Class frm8_15
         Me.Controls.Add(Me.btnMoveLast)
         Me.Controls.Add(Me.btnMoveFirst)
         Me.Controls.Add(Me.btnMoveNext)
-        Me.Controls.Add(Me.btnmovePrevious)
+        Me.Controls.Add(Me.btnMovePrevious)
         Me.Font = New System.Drawing.Font("メイリオ", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Margin = New System.Windows.Forms.Padding(6)
         Me.Name = "frm8_15"
@@ -141,6 +141,6 @@ Partial Class frm8_15
     Friend WithEvents btnMoveFirst As System.Windows.Forms.Button
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents btnMoveNext As System.Windows.Forms.Button
-    Friend WithEvents btnmovePrevious As System.Windows.Forms.Button
+    Friend WithEvents btnMovePrevious As System.Windows.Forms.Button
     Friend WithEvents btnRemoveRecord As System.Windows.Forms.Button
 End Class

@@ -28,7 +28,7 @@ Public Class frm8_15
         BindingSource1.MoveFirst()
     End Sub
     '前のレコードへ移動ボタン
-    Private Sub btnmovePrevious_Click(sender As Object, e As EventArgs) Handles btnmovePrevious.Click
+    Private Sub btnMovePrevious_Click(sender As Object, e As EventArgs) Handles btnMovePrevious.Click
         BindingSource1.MovePrevious()
     End Sub
     '次のレコードへボタン

@@ -24,7 +24,7 @@ Partial Class frm9_2
     Private Sub InitializeComponent()
         Me.chkColumnHeadersVisible = New System.Windows.Forms.CheckBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.chkColmunVisible = New System.Windows.Forms.CheckBox()
+        Me.chkColumnVisible = New System.Windows.Forms.CheckBox()
         Me.cmbColumns = New System.Windows.Forms.ComboBox()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -51,14 +51,14 @@ Partial Class frm9_2
         Me.DataGridView1.Size = New System.Drawing.Size(472, 192)
         Me.DataGridView1.TabIndex = 5
         '
-        'chkColmunVisible
+        'chkColumnVisible
         '
-        Me.chkColmunVisible.AutoSize = True
-        Me.chkColmunVisible.Location = New System.Drawing.Point(268, 22)
-        Me.chkColmunVisible.Name = "chkColmunVisible"
-        Me.chkColmunVisible.Size = New System.Drawing.Size(15, 14)
-        Me.chkColmunVisible.TabIndex = 6
-        Me.chkColmunVisible.UseVisualStyleBackColor = True
+        Me.chkColumnVisible.AutoSize = True
+        Me.chkColumnVisible.Location = New System.Drawing.Point(268, 22)
+        Me.chkColumnVisible.Name = "chkColumnVisible"
+        Me.chkColumnVisible.Size = New System.Drawing.Size(15, 14)
+        Me.chkColumnVisible.TabIndex = 6
+        Me.chkColumnVisible.UseVisualStyleBackColor = True
         '
         'cmbColumns
         '
@@ -74,7 +74,7 @@ Partial Class frm9_2
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(513, 256)
         Me.Controls.Add(Me.cmbColumns)
-        Me.Controls.Add(Me.chkColmunVisible)
+        Me.Controls.Add(Me.chkColumnVisible)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.chkColumnHeadersVisible)
         Me.Font = New System.Drawing.Font("メイリオ", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -88,7 +88,7 @@ Partial Class frm9_2
     End Sub
     Friend WithEvents chkColumnHeadersVisible As System.Windows.Forms.CheckBox
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents chkColmunVisible As System.Windows.Forms.CheckBox
+    Friend WithEvents chkColumnVisible As System.Windows.Forms.CheckBox
     Friend WithEvents cmbColumns As System.Windows.Forms.ComboBox
 
 End Class

@@ -20,8 +20,8 @@ Public Class frm9_2
 
         ' Columns exist only after DataSource and DataMember are set, so the list must be filled
         ' after binding.
-        For Each dr As DataGridViewColumn In DataGridView1.Columns
-            cmbColumns.Items.Add(dr.Name)
+        For Each col As DataGridViewColumn In DataGridView1.Columns
+            cmbColumns.Items.Add(col.Name)
         Next
 
     End Sub
@@ -30,17 +30,17 @@ Public Class frm9_2
         DataGridView1.ColumnHeadersVisible = chkColumnHeadersVisible.Checked
     End Sub
 
-    Private Sub chkColmunVisible_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkColmunVisible.CheckedChanged
+    Private Sub chkColumnVisible_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkColumnVisible.CheckedChanged
         ' Text can be typed as well as picked, so it may name no column.
         Dim column As DataGridViewColumn = DataGridView1.Columns(cmbColumns.Text)
         If column IsNot Nothing Then
-            column.Visible = chkColmunVisible.Checked
+            column.Visible = chkColumnVisible.Checked
         End If
     End Sub
 
     Private Sub cmbColumns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbColumns.SelectedIndexChanged
-        ' Setting Checked here raises chkColmunVisible_CheckedChanged, which writes the same
+        ' Setting Checked here raises chkColumnVisible_CheckedChanged, which writes the same
         ' visibility back to the column.
-        chkColmunVisible.Checked = DataGridView1.Columns(cmbColumns.Text).Visible
+        chkColumnVisible.Checked = DataGridView1.Columns(cmbColumns.Text).Visible
     End Sub
 End Class
