@@ -12,9 +12,8 @@ Public Class frm8_2
         Dim dtSet As DataSet = New DataSet
         da.Fill(dtSet, "USERS_TBL")
 
-        Dim dtTable As DataTable = New DataTable
         ' The name must match the one passed to Fill.
-        dtTable = dtSet.Tables("USERS_TBL")
+        Dim dtTable As DataTable = dtSet.Tables("USERS_TBL")
 
         DataGridView1.DataSource = dtTable
 

@@ -4,7 +4,7 @@ Public Class frm8_6
     Private Sub frm8_6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Holds the No column returned by Add; it becomes the primary key, so duplicate or null No
         ' values are rejected.
-        Dim Column As New DataColumn
+        Dim Column As DataColumn
 
 
         '列の追加
